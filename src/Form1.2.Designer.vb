@@ -1,0 +1,67 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents imlIcons As System.Windows.Forms.ImageList
+    Friend WithEvents PB00 As System.Windows.Forms.PictureBox
+    Friend WithEvents imlButtons As System.Windows.Forms.ImageList
+    Friend WithEvents PB01 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB02 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB03 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB04 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB05 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB06 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB07 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB09 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB08 As System.Windows.Forms.PictureBox
+    Friend WithEvents PB14 As System.Windows.Forms.PictureBox
+    Friend WithEvents imlTabs As System.Windows.Forms.ImageList
+    Friend WithEvents PT0 As System.Windows.Forms.PictureBox
+    Friend WithEvents PT1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PT2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PT3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PT4 As System.Windows.Forms.PictureBox
+    Friend WithEvents pan00 As System.Windows.Forms.Panel
+    Friend WithEvents lblN00 As System.Windows.Forms.Label
+    Friend WithEvents lblS00 As System.Windows.Forms.Label
+    Friend WithEvents PI00 As System.Windows.Forms.PictureBox
+    Friend WithEvents pcNoot0 As System.Windows.Forms.PictureBox
+    Friend WithEvents pan01 As System.Windows.Forms.Panel
+    Friend WithEvents pcNoot1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblN01 As System.Windows.Forms.Label
+    Friend WithEvents lblS01 As System.Windows.Forms.Label
+    Friend WithEvents PI01 As System.Windows.Forms.PictureBox
+    Friend WithEvents pan02 As System.Windows.Forms.Panel
+    Friend WithEvents pcNoot2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblN02 As System.Windows.Forms.Label
+    Friend WithEvents lblS02 As System.Windows.Forms.Label
+    Friend WithEvents PI02 As System.Windows.Forms.PictureBox
+    Friend WithEvents pan03 As System.Windows.Forms.Panel
+    Friend WithEvents pcNoot3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblN03 As System.Windows.Forms.Label
+    Friend WithEvents lblS03 As System.Windows.Forms.Label
+    Friend WithEvents PI03 As System.Windows.Forms.PictureBox
+    Friend WithEvents pan04 As System.Windows.Forms.Panel
+    Friend WithEvents pcNoot4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblN04 As System.Windows.Forms.Label
+    Friend WithEvents lblS04 As System.Windows.Forms.Label
+    Friend WithEvents PI04 As System.Windows.Forms.PictureBox
+    Friend WithEvents pan09 As System.Windows.Forms.Panel
+    Friend WithEvents pcNoot9 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblN09 As System.Windows.Forms.Label
+    Friend WithEvents lblS09 As System.Windows.Forms.Label
+    Friend WithEvents PI09 As System.Windows.Forms.PictureBox
+    Friend WithEvents pan08 As System.Windows.Forms.Panel
+    Friend WithEvents pcNoot8 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblN08 As System.Windows.Forms.Label
+    Friend WithEvents lblS08 As System.Windows.Forms.Label
+    Friend WithEvents PI08 As System.Windows.Forms.PictureBox
+    Friend WithEvents pan07 As System.Windows.Forms.Panel
+    Friend WithEvents pcNoot7 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblN07 As System.Windows.Forms.Label
+
+End Class
