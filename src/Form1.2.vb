@@ -668,11 +668,18 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
                 Tlab(i).Visible = True
                 Tapp(i).Image = imlTabs.Images(0)
                 Tlab(i).ForeColor = Color.FromArgb(70, 70, 70)
+                Tlab(i).Text = "P" & (i + 1).ToString
             Next
             Tapp(0).Image = imlTabs.Images(1)
             Tlab(0).ForeColor = Color.White
 
             Lighter(0)
+            RemPos(0) = 0
+            RemPos(1) = 0
+            RemPos(2) = 0
+            Cat = 0
+            lastCat = 0
+            Tappie = 0
 
             j = 0
             ' Matches any column 1 text containing a 0 digit. The first such row in column-0 order

@@ -79,6 +79,7 @@ Partial Public Class Form1
 
                 Tapp(i).Image = imlTabs.Images(0)
                 Tlab(i).ForeColor = Color.FromArgb(70, 70, 70)
+                Tlab(i).Text = "P" & (i + 1).ToString
                 i = i + 1
             Loop Until i > 4
 
@@ -86,10 +87,13 @@ Partial Public Class Form1
             Tlab(0).ForeColor = Color.White
             Neutraal()
             Lighter(0)
-            ' Resets the remembered place to category 0, page 0, row 0.
+            ' Resets the remembered place, the category and the page to category 0, page 0, row 0.
             RemPos(0) = 0
             RemPos(1) = 0
             RemPos(2) = 0
+            Cat = 0
+            lastCat = 0
+            Tappie = 0
             '   ¡¡¡============================?Buttons_Load
             j = 0
             ' Finds the first row whose category column contains "0". Column 0 must be sorted
@@ -185,6 +189,7 @@ Partial Public Class Form1
 
                 Tapp(i).Image = imlTabs.Images(0)
                 Tlab(i).ForeColor = Color.FromArgb(70, 70, 70)
+                Tlab(i).Text = "P" & (i + 1).ToString
                 i = i + 1
             Loop Until i > 4
 
@@ -199,6 +204,9 @@ Partial Public Class Form1
             RemPos(0) = 0
             RemPos(1) = 0
             RemPos(2) = 0
+            Cat = 0
+            lastCat = 0
+            Tappie = 0
 
             Lighter(0)
         End If
@@ -273,7 +281,7 @@ Partial Public Class Form1
         ' the category, page and row.
         If txtSearch.Visible = False And panMeasure.Visible = False And panTempo.Visible = False Then
             RemPos(0) = Cat
-            RemPos(1) = TabMem
+            RemPos(1) = Tappie
             RemPos(2) = What
             Lighter(What)
         Else
@@ -314,8 +322,8 @@ Partial Public Class Form1
                 Do
                     Tapp(i).Image = imlTabs.Images(0)
                     Tlab(i).ForeColor = Color.FromArgb(70, 70, 70)
-                    ' Tab captions are rebuilt as P1 to P5 because Tabber and the other resets
-                    ' only recolor them.
+                    ' Tab captions are rebuilt as P1 to P5, because results mode relabels them R1
+                    ' to R5 and Tabber only recolors them.
                     Tlab(i).Text = "P" + (i + 1).ToString
 
                     i = i + 1
