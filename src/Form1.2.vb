@@ -635,13 +635,15 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
                     Vlak(i).Visible = False
                 End Try
             Next
-        End If
 
-        ' With exactly 20, 30, 40 or 50 rows, the tenth slot on the last tab is hidden.
-        If Tappie = 1 And Data(Cat).Rows.Count = 20 Then pan09.Visible = False
-        If Tappie = 2 And Data(Cat).Rows.Count = 30 Then pan09.Visible = False
-        If Tappie = 3 And Data(Cat).Rows.Count = 40 Then pan09.Visible = False
-        If Tappie = 4 And Data(Cat).Rows.Count = 50 Then pan09.Visible = False
+            ' With 9, 19, 29, 39 or 49 hits (the grid counts its new row too), the tenth slot on the
+            ' last tab is hidden.
+            If Tappie = 0 And Data(Cat).Rows.Count = 10 Then pan09.Visible = False
+            If Tappie = 1 And Data(Cat).Rows.Count = 20 Then pan09.Visible = False
+            If Tappie = 2 And Data(Cat).Rows.Count = 30 Then pan09.Visible = False
+            If Tappie = 3 And Data(Cat).Rows.Count = 40 Then pan09.Visible = False
+            If Tappie = 4 And Data(Cat).Rows.Count = 50 Then pan09.Visible = False
+        End If
 
     End Sub
 
