@@ -35,6 +35,14 @@ Module Ui
         Raise(Target, Handler, New MouseEventArgs(Button, 1, X, 0, 0))
     End Sub
 
+    ''' <summary>Drags a tempo handle by Distance pixels and lets it go.</summary>
+    Sub Drag(Handle As Control, Distance As Integer)
+        Mouse(Handle, "OnMouseMove", MouseButtons.None, 0)
+        Mouse(Handle, "OnMouseDown", MouseButtons.Left, 0)
+        Mouse(Handle, "OnMouseMove", MouseButtons.Left, Distance)
+        Mouse(Handle, "OnMouseUp", MouseButtons.Left, Distance)
+    End Sub
+
     Function Find(Main As Form1, Name As String) As Control
         Return Main.Controls.Find(Name, True)(0)
     End Function
@@ -93,6 +101,20 @@ Module Ui
             Next
         Next
         Return Hits
+    End Function
+
+    ''' <summary>The hits of every lit category, each as Listed gives it.</summary>
+    Function AllListed(Main As Form1) As List(Of String)
+        Dim Hits As New List(Of String)
+        For Each Category In Lit(Main)
+            Hits.AddRange(Listed(Main, Category))
+        Next
+        Return Hits
+    End Function
+
+    ''' <summary>A catalogue row as Listed shows it.</summary>
+    Function Entry(Row As String()) As String
+        Return Row(2) & " " & Val(Row(3)) & " " & Row(6)
     End Function
 
     ''' <summary>The catalogue rows that Form1 loaded into dgrMain, in the grid's order.</summary>
