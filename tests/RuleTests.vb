@@ -31,7 +31,8 @@ Public Class RuleTests
                 ' Category 13, the only one with two pages, leaves other tabs than the one clicked next.
                 Click(If(Category = 13, Main.PB00, Main.PB13))
                 Click(Find(Main, "PB" & Category.ToString("00")))
-                Dim Count = Rows.Where(Function(r) CInt(r(1)) = Category).Count()
+                Dim Name = Category.ToString()
+                Dim Count = Rows.Where(Function(r) r(1) = Name).Count()
                 Dim Pages = Tabs(Main).Split(" "c).Length
                 Assert.Equal((Count + 9) \ 10, Pages)
                 Click(Find(Main, "PT" & (Pages - 1)))
