@@ -1276,7 +1276,7 @@ Partial Class Form1
         Me.lblN05.Name = "lblN05"
         Me.lblN05.Size = New System.Drawing.Size(37, 17)
         Me.lblN05.TabIndex = 39
-        Me.lblN05.Text = "79"
+        Me.lblN05.Text = "70"
         Me.lblN05.TextAlign = System.Drawing.ContentAlignment.BottomRight
         '
         'lblS05

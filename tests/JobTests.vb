@@ -11,6 +11,8 @@ Public Class JobTests
             Assert.Equal(600, Catalogue(Main).Count)
             Assert.Equal({"SkyPop", "KissDancePop", "BoyBandPop", "CinematicPop", "BritishDancePop",
                           "SongwriterBallad", "UnpluggedBallad", "6-8GuitarBallad", "12-8PopBallad", "EpicDivaBallad"}, Shown(Main))
+            Assert.Equal(Catalogue(Main).Take(10).Select(Function(Row) CStr(Val(Row(3)))),
+                         Enumerable.Range(0, 10).Select(Function(i) Find(Main, "lblN0" & i).Text))
             Assert.Equal(0, Highlighted(Main))
             Assert.Equal({0}, Lit(Main))
             Assert.Equal("P1 P2 P3 P4 P5", Tabs(Main))
