@@ -610,7 +610,7 @@ Partial Class Form1
         Me.lblN00.ForeColor = System.Drawing.Color.Gainsboro
         Me.lblN00.Location = New System.Drawing.Point(235, 4)
         Me.lblN00.Name = "lblN00"
-        Me.lblN00.Size = New System.Drawing.Size(39, 15)
+        Me.lblN00.Size = New System.Drawing.Size(39, 17)
         Me.lblN00.TabIndex = 39
         Me.lblN00.Text = "125"
         Me.lblN00.TextAlign = System.Drawing.ContentAlignment.BottomRight
