@@ -33,8 +33,9 @@ Public Class Resizer
 
     ''' <summary>
     ''' Sets each recorded control's bounds to the recorded ones scaled by the client size now
-    ''' against the recorded one, and its font size by the height ratio. A minimized window has a
-    ''' client size of zero and leaves every control as it was.
+    ''' against the recorded one, and its font size by the height ratio, keeping the family and
+    ''' style that the font has now. A minimized window has a client size of zero and leaves every
+    ''' control as it was.
     ''' </summary>
     Public Sub ResizeAllControls(ByVal Container As Control)
         If Container.ClientSize.Width = 0 Or Container.ClientSize.Height = 0 Then Exit Sub
@@ -43,7 +44,7 @@ Public Class Resizer
 
         For Each Rec As Recorded In Found
             Rec.Ctrl.Bounds = New Rectangle(Rec.Bounds.X * xRatio, Rec.Bounds.Y * yRatio, Rec.Bounds.Width * xRatio, Rec.Bounds.Height * yRatio)
-            Rec.Ctrl.Font = New Font(Rec.Font.FontFamily, Rec.Font.Size * yRatio, Rec.Font.Style, Rec.Font.Unit)
+            Rec.Ctrl.Font = New Font(Rec.Ctrl.Font.FontFamily, Rec.Font.Size * yRatio, Rec.Ctrl.Font.Style, Rec.Font.Unit)
         Next
     End Sub
 
