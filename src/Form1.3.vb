@@ -431,7 +431,7 @@ Partial Public Class Form1
             Case "Tempo"
                 For i = 0 To x
                     ' Both ends of the range are inclusive.
-                    If dgrMain.Rows(i).Cells(3).Value >= TempoMin And dgrMain.Rows(i).Cells(3).Value <= tempoMax Then
+                    If Val(dgrMain.Rows(i).Cells(3).Value) >= TempoMin And Val(dgrMain.Rows(i).Cells(3).Value) <= tempoMax Then
                         ' The category column is used as the index into Data, Knop, Klab and
                         ' Remem, so it must be between 0 and 15. The arguments follow the columns
                         ' that GridCreator adds, taken from grid columns 2 to 8.

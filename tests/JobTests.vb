@@ -108,6 +108,8 @@ Public Class JobTests
     <Fact>
     Sub TempoSliderListsTheStylesInsideItsRange()
         Using Main = Started()
+            ' A tempo text with more after its number is searched by that number, as the slots show it.
+            Main.dgrMain.Rows.Add(Split("601,11,TempoTextSwing,110 bpm,4/4, ,P4-3,11,0", ","))
             Click(Main.Ptempo)
             Assert.Equal(Enumerable.Range(0, 16), Lit(Main))
             Assert.Equal(18, Listed(Main, 13).Count)
