@@ -446,8 +446,9 @@ Partial Public Class Form1
             Case "Style"
                 For i = 0 To x
                     ' A case-insensitive substring match. Empty search text matches every row,
-                    ' because InStr returns 1 for an empty search string.
-                    If InStr(UCase(dgrMain.Rows(i).Cells(2).Value), UCase(txtData.Text)) > 0 Then
+                    ' because InStr returns 1 for an empty search string. A name's "&&" is the "&"
+                    ' its label shows.
+                    If InStr(UCase(Replace(dgrMain.Rows(i).Cells(2).Value, "&&", "&")), UCase(txtData.Text)) > 0 Then
 
                         Data(dgrMain.Rows(i).Cells(1).Value).Rows.Add(dgrMain.Rows(i).Cells(2).Value, Val(dgrMain.Rows(i).Cells(3).Value).ToString, dgrMain.Rows(i).Cells(4).Value,
                                                                    dgrMain.Rows(i).Cells(5).Value, dgrMain.Rows(i).Cells(6).Value, dgrMain.Rows(i).Cells(7).Value, dgrMain.Rows(i).Cells(8).Value)

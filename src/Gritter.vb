@@ -171,9 +171,9 @@ Public Class Gritter
         Grid.Rows.Add(Split("129,3,60sUnderground,132,4/4, ,P1-7,3,0", ","))
         Grid.Rows.Add(Split("130,3,60sPianoPop,116,4/4, ,P1-8,3,0", ","))
         Grid.Rows.Add(Split("131,3,60sChartSwing,124,4/4, ,P1-9,3,0", ","))
-        ' The name is stored with the doubled ampersand exactly as typed. A DataGridView cell
-        ' keeps both characters, so a name search or filter compares against "&&", not a single
-        ' "&". The same applies to every "R&&B" and "Rock&&Roll" name below.
+        ' The name is stored with the doubled ampersand, which a label shows as a single "&". The
+        ' name search reads "&&" as "&" too. The same applies to every "R&&B" and "Rock&&Roll"
+        ' name below.
         Grid.Rows.Add(Split("132,3,Rock&&Roll,172,4/4,Session,P2-0,3,0", ","))
         Grid.Rows.Add(Split("133,3,50sRock&&Roll,160,4/4, ,P2-1,3,0", ","))
         Grid.Rows.Add(Split("134,3,60sRock&&Roll,164,4/4, ,P2-2,3,0", ","))
@@ -434,7 +434,7 @@ Public Class Gritter
         Grid.Rows.Add(Split("372,9,HappyBeat,090,4/4, ,P1-1,9,0", ","))
         Grid.Rows.Add(Split("373,9,OrchestralSwing1,126,4/4, ,P1-2,9,0", ","))
         Grid.Rows.Add(Split("374,9,OrchestralSwing2,152,4/4, ,P1-3,9,0", ","))
-        Grid.Rows.Add(Split("375,9,Orchestral6-8,062,4/4, ,P1-4,9,0", ","))
+        Grid.Rows.Add(Split("375,9,Orchestral6-8,062,6/8, ,P1-4,9,0", ","))
         Grid.Rows.Add(Split("376,9,LushBallad,076,4/4, ,P1-5,9,0", ","))
         Grid.Rows.Add(Split("377,9,DreamyBallad,063,4/4, ,P1-6,9,0", ","))
         Grid.Rows.Add(Split("378,9,EasyBallad,094,4/4, ,P1-7,9,0", ","))
@@ -666,9 +666,7 @@ Public Class Gritter
         Grid.Rows.Add(Split("591,15,MegaFox,126,4/4, ,P5-0,6,0", ","))
         Grid.Rows.Add(Split("592,15,OrchestralSoftRock,076,4/4, ,P5-1,9,0", ","))
         Grid.Rows.Add(Split("593,15,PartyKrainer,142,4/4, ,P5-2,14,0", ","))
-        ' This type field holds "Session " with a trailing space, because Split keeps the space
-        ' before the comma. An exact comparison with "Session" does not match this row.
-        Grid.Rows.Add(Split("594,15,PolkaTrumpet,118,4/4,Session ,P5-3,14,0", ","))
+        Grid.Rows.Add(Split("594,15,PolkaTrumpet,118,4/4,Session,P5-3,14,0", ","))
         Grid.Rows.Add(Split("595,15,SchlagerBoom1,124,4/4, ,P5-4,6,0", ","))
         Grid.Rows.Add(Split("596,15,SchlagerBoom2,129,4/4, ,P5-5,6,0", ","))
         Grid.Rows.Add(Split("597,15,SchlagerFever,127,4/4, ,P5-6,6,0", ","))

@@ -94,7 +94,7 @@ Public Class JobTests
             Assert.Equal("R1", Tabs(Main))
             Assert.Equal(Color.Pink.ToArgb(), Shade(Main.PB14).ToArgb())
 
-            Main.txtSearch.Text = "r&&b"
+            Main.txtSearch.Text = "r&b"
             Raise(Main.Timer1, "OnTick", EventArgs.Empty)
             Assert.Equal({5, 15}, Lit(Main))
             Assert.Equal({"60sChartR&&B 116 P1-9", "60sPopR&&B 128 P2-4"}, Listed(Main, 15))
