@@ -353,7 +353,7 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
 
             ' Resorting by column 0 is required before j is searched, because search mode sorts by
             ' column 2.
-            dgrMain.Sort(dgrMain.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Number), System.ComponentModel.ListSortDirection.Ascending)
             Knop(lastCat).Image = imlButtons.Images(0)
             Klab(lastCat).ForeColor = Color.Gainsboro
 
@@ -421,7 +421,7 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
             ' must be contiguous in column-0 order. At least one row must match, or the index runs
             ' past the last row.
             j = 0
-            Do Until InStr(dgrMain.Rows(j).Cells(1).Value, Cat.ToString, CompareMethod.Text) > 0
+            Do Until InStr(dgrMain.Rows(j).Cells(MainColumn.Category).Value, Cat.ToString, CompareMethod.Text) > 0
                 j = j + 1
             Loop
             Styler(j)
@@ -517,21 +517,20 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
                 Vlak(l).Visible = True
                 Try
                     Styl(l).Font = New Font("Verdana", FontSizer)
-                    ' Data grids and dgrMain use different column layouts. Here 0 is the name, 1
-                    ' the number, 3 the comment, 4 the location, 5 the icon index and 6 the
-                    ' narrow-font flag. In dgrMain the same fields are 2, 3, 5, 7 and 8.
-                    Styl(l).Text = Data(Cat).Rows(l).Cells(0).Value
+                    ' Data grids and dgrMain use different column layouts: ResultColumn here and
+                    ' MainColumn in dgrMain.
+                    Styl(l).Text = Data(Cat).Rows(l).Cells(ResultColumn.Style).Value
 
 
-                    If Data(Cat).Rows(l).Cells(6).Value = "1" Then Styl(l).Font = New Font("Arial Narrow", FontSizer)
+                    If Data(Cat).Rows(l).Cells(ResultColumn.Font).Value = "1" Then Styl(l).Font = New Font("Arial Narrow", FontSizer)
 
 
-                    Noot(l).Text = Data(Cat).Rows(l).Cells(1).Value
+                    Noot(l).Text = Data(Cat).Rows(l).Cells(ResultColumn.Tempo).Value
 
 
-                    Cmnt(l).Text = Data(Cat).Rows(l).Cells(3).Value
-                    Locn(l).Text = Data(Cat).Rows(l).Cells(4).Value
-                    Dim num As Integer = Data(Cat).Rows(l).Cells(5).Value
+                    Cmnt(l).Text = Data(Cat).Rows(l).Cells(ResultColumn.Comment).Value
+                    Locn(l).Text = Data(Cat).Rows(l).Cells(ResultColumn.Location).Value
+                    Dim num As Integer = Data(Cat).Rows(l).Cells(ResultColumn.Icon).Value
                     Icnn(l).Image = imlIcons.Images(num)
                     Vlak(l).Visible = True
                 Catch
@@ -558,7 +557,7 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
         If txtSearch.Visible = False And panTempo.Visible = False And panMeasure.Visible = False Then
 
 
-            dgrMain.Sort(dgrMain.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Number), System.ComponentModel.ListSortDirection.Ascending)
 
             For i = 0 To 9
                 Vlak(i).Visible = True
@@ -576,21 +575,21 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
                     ' The row is the category's first row plus ten per tab plus the slot. For
                     ' example, j = 120, tab 2 and slot 3 give row 143. A row whose column 1 is not
                     ' Cat belongs to the next category, so its slot is hidden.
-                    If dgrMain.Rows(j + Tappie * 10 + i).Cells(1).Value = Cat Then
+                    If dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Category).Value = Cat Then
                         Styl(i).Font = New Font("Verdana", FontSizer)
-                        Styl(i).Text = dgrMain.Rows(j + Tappie * 10 + i).Cells(2).Value
+                        Styl(i).Text = dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Style).Value
 
 
-                        If dgrMain.Rows(j + Tappie * 10 + i).Cells(8).Value = "1" Then Styl(i).Font = New Font("Arial Narrow", FontSizer)
+                        If dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Font).Value = "1" Then Styl(i).Font = New Font("Arial Narrow", FontSizer)
 
 
                         ' Val normalises the number text, so "007" shows as "7".
-                        Noot(i).Text = Val(dgrMain.Rows(j + Tappie * 10 + i).Cells(3).Value).ToString
-                        Cmnt(i).Text = dgrMain.Rows(j + Tappie * 10 + i).Cells(5).Value
+                        Noot(i).Text = Val(dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Tempo).Value).ToString
+                        Cmnt(i).Text = dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Comment).Value
 
                         ' Browse mode leaves the location blank.
                         Locn(i).Text = " "
-                        Dim num As Integer = dgrMain.Rows(j + Tappie * 10 + i).Cells(7).Value
+                        Dim num As Integer = dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Icon).Value
                         Icnn(i).Image = imlIcons.Images(num)
                     Else
                         Vlak(i).Visible = False
@@ -618,16 +617,16 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
             For i = 0 To 9
                 Try
                     Styl(i).Font = New Font("Verdana", FontSizer)
-                    Styl(i).Text = Data(Cat).Rows(Tappie * 10 + i).Cells(0).Value
+                    Styl(i).Text = Data(Cat).Rows(Tappie * 10 + i).Cells(ResultColumn.Style).Value
 
 
-                    If Data(Cat).Rows(Tappie * 10 + i).Cells(6).Value = "1" Then Styl(i).Font = New Font("Arial Narrow", FontSizer)
+                    If Data(Cat).Rows(Tappie * 10 + i).Cells(ResultColumn.Font).Value = "1" Then Styl(i).Font = New Font("Arial Narrow", FontSizer)
 
 
-                    Noot(i).Text = Val(Data(Cat).Rows(Tappie * 10 + i).Cells(1).Value).ToString
-                    Cmnt(i).Text = Data(Cat).Rows(Tappie * 10 + i).Cells(3).Value
-                    Locn(i).Text = Data(Cat).Rows(Tappie * 10 + i).Cells(4).Value
-                    Dim num As Integer = Data(Cat).Rows(Tappie * 10 + i).Cells(5).Value
+                    Noot(i).Text = Val(Data(Cat).Rows(Tappie * 10 + i).Cells(ResultColumn.Tempo).Value).ToString
+                    Cmnt(i).Text = Data(Cat).Rows(Tappie * 10 + i).Cells(ResultColumn.Comment).Value
+                    Locn(i).Text = Data(Cat).Rows(Tappie * 10 + i).Cells(ResultColumn.Location).Value
+                    Dim num As Integer = Data(Cat).Rows(Tappie * 10 + i).Cells(ResultColumn.Icon).Value
                     Icnn(i).Image = imlIcons.Images(num)
                     Vlak(i).Visible = True
                 Catch
@@ -654,7 +653,7 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
 
         txtSearch.Visible = IIf(txtSearch.Visible = True, False, True)
         If txtSearch.Visible = False Then
-            dgrMain.Sort(dgrMain.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Number), System.ComponentModel.ListSortDirection.Ascending)
 
             lblActive.Visible = False
             txtSearch.Text = ""
@@ -686,7 +685,7 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
             j = 0
             ' Matches any column 1 text containing a 0 digit. The first such row in column-0 order
             ' becomes the start row.
-            Do Until InStr(dgrMain.Rows(j).Cells(1).Value, 0.ToString, CompareMethod.Text) > 0
+            Do Until InStr(dgrMain.Rows(j).Cells(MainColumn.Category).Value, 0.ToString, CompareMethod.Text) > 0
                 j = j + 1
             Loop
             Styler(j)
@@ -694,7 +693,7 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
         Else
             ' Opening search sorts dgrMain by name. Closing it restores the column-0 order that j
             ' and the tab offsets depend on.
-            dgrMain.Sort(dgrMain.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Style), System.ComponentModel.ListSortDirection.Ascending)
             Neutraal()
             lblActive.Left = Psearch.Left
             lblActive.Visible = True

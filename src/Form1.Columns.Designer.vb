@@ -48,7 +48,7 @@ Partial Class Form1
     Friend WithEvents Ico As DataGridViewTextBoxColumn
     Friend WithEvents Font As DataGridViewTextBoxColumn
 
-    Public Enum M As Short
+    Public Enum MainColumn As Short
         Number = 0
         Category = 1
         Style = 2
@@ -60,7 +60,7 @@ Partial Class Form1
         Font = 8
     End Enum
 
-    Public Enum S As Short
+    Public Enum ResultColumn As Short
         Style = 0
         Tempo = 1
         Measure = 2

@@ -15,7 +15,7 @@ Partial Public Class Form1
         If panMeasure.Visible Then
             ' Search results are added in the grid's current order, so this sort on column 2
             ' (style name) sets the order of the hits.
-            dgrMain.Sort(dgrMain.Columns(2), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Style), System.ComponentModel.ListSortDirection.Ascending)
             lblActive.Left = Pmeasure.Left
             lblActive.Visible = True
             Clearer()
@@ -57,7 +57,7 @@ Partial Public Class Form1
         If txtSearch.Visible = False And panTempo.Visible = False And panMeasure.Visible = False Then
             ' Restores the sort on column 0, because paging reads consecutive rows starting from
             ' the first row of a category.
-            dgrMain.Sort(dgrMain.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Number), System.ComponentModel.ListSortDirection.Ascending)
             lblActive.Visible = False
             txtSearch.Text = ""
             '   ¡¡¡============================?Neutral
@@ -99,7 +99,7 @@ Partial Public Class Form1
             ' Finds the first row whose category column contains "0". Column 0 must be sorted
             ' first so that the category's rows are contiguous. If no row matches, Rows(j) goes
             ' past the end and throws.
-            While InStr(dgrMain.Rows(j).Cells(1).Value, 0.ToString(), CompareMethod.Text) <= 0
+            While InStr(dgrMain.Rows(j).Cells(MainColumn.Category).Value, 0.ToString(), CompareMethod.Text) <= 0
                 j = j + 1
             End While
             Styler(j)
@@ -158,7 +158,7 @@ Partial Public Class Form1
         panMeasure.Visible = False
         panTempo.Visible = IIf(panTempo.Visible = True, False, True)
         If panTempo.Visible Then
-            dgrMain.Sort(dgrMain.Columns(3), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Tempo), System.ComponentModel.ListSortDirection.Ascending)
             lblActive.Left = Ptempo.Left
             lblActive.Visible = True
             Clearer()
@@ -167,7 +167,7 @@ Partial Public Class Form1
         End If
 
         If Not panTempo.Visible Then
-            dgrMain.Sort(dgrMain.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Number), System.ComponentModel.ListSortDirection.Ascending)
             lblActive.Visible = False
             txtSearch.Text = ""
             '   ¡¡¡============================?Neutral
@@ -197,7 +197,7 @@ Partial Public Class Form1
             Tlab(0).ForeColor = Color.White
             '   ¡¡¡============================?Buttons_Load
             j = 0
-            While InStr(dgrMain.Rows(j).Cells(1).Value, 0.ToString(), CompareMethod.Text) <= 0
+            While InStr(dgrMain.Rows(j).Cells(MainColumn.Category).Value, 0.ToString(), CompareMethod.Text) <= 0
                 j = j + 1
             End While
             Styler(j)
@@ -285,7 +285,7 @@ Partial Public Class Form1
             RemPos(2) = What
             Lighter(What)
         Else
-            dgrMain.Sort(dgrMain.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+            dgrMain.Sort(dgrMain.Columns(MainColumn.Number), System.ComponentModel.ListSortDirection.Ascending)
             Dim Plaats As Integer = 0
             Dim Positie As Integer = 0
             ' Characters 2 and 4 of the location text are read as single digits: a 1-based page
@@ -372,7 +372,7 @@ Partial Public Class Form1
                 j = 0
                 ' Finds the first row whose category column contains the current category number
                 ' as text.
-                While InStr(dgrMain.Rows(j).Cells(1).Value, Cat.ToString(), CompareMethod.Text) <= 0
+                While InStr(dgrMain.Rows(j).Cells(MainColumn.Category).Value, Cat.ToString(), CompareMethod.Text) <= 0
                     j = j + 1
                 End While
                 Styler(j)
@@ -397,18 +397,18 @@ Partial Public Class Form1
                         ' row. For example, page 2 (Tappie 1) reads rows j+10 to j+19. A slot is
                         ' hidden when its row belongs to another category or lies past the end of
                         ' the grid, which throws and is caught.
-                        If dgrMain.Rows(j + Tappie * 10 + i).Cells(1).Value = Cat Then
+                        If dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Category).Value = Cat Then
                             Styl(i).Font = New Font("Verdana", FontSizer)
-                            Styl(i).Text = dgrMain.Rows(j + Tappie * 10 + i).Cells(2).Value
+                            Styl(i).Text = dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Style).Value
                             ' A font flag of "1" switches long names to a narrower face at the
                             ' same size.
-                            If dgrMain.Rows(j + Tappie * 10 + i).Cells(8).Value = "1" Then Styl(i).Font = New Font("Arial Narrow", FontSizer)
+                            If dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Font).Value = "1" Then Styl(i).Font = New Font("Arial Narrow", FontSizer)
                             ' Val keeps only the leading number of the tempo text, and gives 0 if
                             ' the text has none.
-                            Noot(i).Text = Val(dgrMain.Rows(j + Tappie * 10 + i).Cells(3).Value).ToString
-                            Cmnt(i).Text = dgrMain.Rows(j + Tappie * 10 + i).Cells(5).Value
+                            Noot(i).Text = Val(dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Tempo).Value).ToString
+                            Cmnt(i).Text = dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Comment).Value
                             Locn(i).Text = " "
-                            Dim Iconne As Integer = dgrMain.Rows(j + Tappie * 10 + i).Cells(7).Value
+                            Dim Iconne As Integer = dgrMain.Rows(j + Tappie * 10 + i).Cells(MainColumn.Icon).Value
                             Icnn(i).Image = imlIcons.Images(Iconne)
 
                         Else
@@ -431,13 +431,13 @@ Partial Public Class Form1
             Case "Tempo"
                 For i = 0 To x
                     ' Both ends of the range are inclusive.
-                    If Val(dgrMain.Rows(i).Cells(3).Value) >= TempoMin And Val(dgrMain.Rows(i).Cells(3).Value) <= tempoMax Then
+                    If Val(dgrMain.Rows(i).Cells(MainColumn.Tempo).Value) >= TempoMin And Val(dgrMain.Rows(i).Cells(MainColumn.Tempo).Value) <= tempoMax Then
                         ' The category column is used as the index into Data, Knop, Klab and
                         ' Remem, so it must be between 0 and 15. The arguments follow the columns
                         ' that GridCreator adds, taken from grid columns 2 to 8.
-                        Data(dgrMain.Rows(i).Cells(1).Value).Rows.Add(dgrMain.Rows(i).Cells(2).Value, Val(dgrMain.Rows(i).Cells(3).Value).ToString, dgrMain.Rows(i).Cells(4).Value,
-                                                                    dgrMain.Rows(i).Cells(5).Value, dgrMain.Rows(i).Cells(6).Value, dgrMain.Rows(i).Cells(7).Value, dgrMain.Rows(i).Cells(8).Value)
-                        Plaats = dgrMain.Rows(i).Cells(1).Value
+                        Data(dgrMain.Rows(i).Cells(MainColumn.Category).Value).Rows.Add(dgrMain.Rows(i).Cells(MainColumn.Style).Value, Val(dgrMain.Rows(i).Cells(MainColumn.Tempo).Value).ToString, dgrMain.Rows(i).Cells(MainColumn.Measure).Value,
+                                                                    dgrMain.Rows(i).Cells(MainColumn.Comment).Value, dgrMain.Rows(i).Cells(MainColumn.Loc).Value, dgrMain.Rows(i).Cells(MainColumn.Icon).Value, dgrMain.Rows(i).Cells(MainColumn.Font).Value)
+                        Plaats = dgrMain.Rows(i).Cells(MainColumn.Category).Value
                         Knop(Plaats).Image = imlButtons.Images(1)
                         Klab(Plaats).ForeColor = Color.Black
                         Remem(Plaats) = True
@@ -448,11 +448,11 @@ Partial Public Class Form1
                     ' A case-insensitive substring match. Empty search text matches every row,
                     ' because InStr returns 1 for an empty search string. A name's "&&" is the "&"
                     ' its label shows.
-                    If InStr(UCase(Replace(dgrMain.Rows(i).Cells(2).Value, "&&", "&")), UCase(txtData.Text)) > 0 Then
+                    If InStr(UCase(Replace(dgrMain.Rows(i).Cells(MainColumn.Style).Value, "&&", "&")), UCase(txtData.Text)) > 0 Then
 
-                        Data(dgrMain.Rows(i).Cells(1).Value).Rows.Add(dgrMain.Rows(i).Cells(2).Value, Val(dgrMain.Rows(i).Cells(3).Value).ToString, dgrMain.Rows(i).Cells(4).Value,
-                                                                   dgrMain.Rows(i).Cells(5).Value, dgrMain.Rows(i).Cells(6).Value, dgrMain.Rows(i).Cells(7).Value, dgrMain.Rows(i).Cells(8).Value)
-                        Plaats = dgrMain.Rows(i).Cells(1).Value
+                        Data(dgrMain.Rows(i).Cells(MainColumn.Category).Value).Rows.Add(dgrMain.Rows(i).Cells(MainColumn.Style).Value, Val(dgrMain.Rows(i).Cells(MainColumn.Tempo).Value).ToString, dgrMain.Rows(i).Cells(MainColumn.Measure).Value,
+                                                                   dgrMain.Rows(i).Cells(MainColumn.Comment).Value, dgrMain.Rows(i).Cells(MainColumn.Loc).Value, dgrMain.Rows(i).Cells(MainColumn.Icon).Value, dgrMain.Rows(i).Cells(MainColumn.Font).Value)
+                        Plaats = dgrMain.Rows(i).Cells(MainColumn.Category).Value
 
                         Knop(Plaats).Image = imlButtons.Images(1)
                         Klab(Plaats).ForeColor = Color.Black
@@ -463,12 +463,12 @@ Partial Public Class Form1
                 For i = 0 To x
                     ' The measure must equal the selected text exactly, so "6/8" does not match
                     ' "6/4".
-                    If dgrMain.Rows(i).Cells(4).Value = DatPut Then
+                    If dgrMain.Rows(i).Cells(MainColumn.Measure).Value = DatPut Then
 
 
-                        Data(dgrMain.Rows(i).Cells(1).Value).Rows.Add(dgrMain.Rows(i).Cells(2).Value, Val(dgrMain.Rows(i).Cells(3).Value).ToString, dgrMain.Rows(i).Cells(4).Value,
-                                                                   dgrMain.Rows(i).Cells(5).Value, dgrMain.Rows(i).Cells(6).Value, dgrMain.Rows(i).Cells(7).Value, dgrMain.Rows(i).Cells(8).Value)
-                        Plaats = dgrMain.Rows(i).Cells(1).Value
+                        Data(dgrMain.Rows(i).Cells(MainColumn.Category).Value).Rows.Add(dgrMain.Rows(i).Cells(MainColumn.Style).Value, Val(dgrMain.Rows(i).Cells(MainColumn.Tempo).Value).ToString, dgrMain.Rows(i).Cells(MainColumn.Measure).Value,
+                                                                   dgrMain.Rows(i).Cells(MainColumn.Comment).Value, dgrMain.Rows(i).Cells(MainColumn.Loc).Value, dgrMain.Rows(i).Cells(MainColumn.Icon).Value, dgrMain.Rows(i).Cells(MainColumn.Font).Value)
+                        Plaats = dgrMain.Rows(i).Cells(MainColumn.Category).Value
 
 
                         Knop(Plaats).Image = imlButtons.Images(1)
@@ -589,12 +589,12 @@ Partial Public Class Form1
         Do
             Vlak(i).Visible = True
             Styl(i).Font = New Font("Verdana", FontSizer)
-            Styl(i).Text = dgrMain.Rows(ListValue + i).Cells(2).Value
-            If dgrMain.Rows(ListValue + i).Cells(8).Value = "1" Then Styl(i).Font = New Font("Arial Narrow", FontSizer)
-            Noot(i).Text = Val(dgrMain.Rows(ListValue + i).Cells(3).Value).ToString
-            Cmnt(i).Text = dgrMain.Rows(ListValue + i).Cells(5).Value
+            Styl(i).Text = dgrMain.Rows(ListValue + i).Cells(MainColumn.Style).Value
+            If dgrMain.Rows(ListValue + i).Cells(MainColumn.Font).Value = "1" Then Styl(i).Font = New Font("Arial Narrow", FontSizer)
+            Noot(i).Text = Val(dgrMain.Rows(ListValue + i).Cells(MainColumn.Tempo).Value).ToString
+            Cmnt(i).Text = dgrMain.Rows(ListValue + i).Cells(MainColumn.Comment).Value
             Locn(i).Text = " "
-            Dim Iconne As Integer = dgrMain.Rows(ListValue + i).Cells(7).Value
+            Dim Iconne As Integer = dgrMain.Rows(ListValue + i).Cells(MainColumn.Icon).Value
             ' The icon column is an index into imlIcons and must be within the list's range.
             Icnn(i).Image = imlIcons.Images(Iconne)
             i = i + 1
