@@ -46,7 +46,7 @@ Partial Class Form1
     Friend WithEvents DataGridViewTextBoxColumn74 As DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn75 As DataGridViewTextBoxColumn
     Friend WithEvents Ico As DataGridViewTextBoxColumn
-    Friend WithEvents Font As DataGridViewTextBoxColumn
+    Friend WithEvents FontFlag As DataGridViewTextBoxColumn
 
     Public Enum MainColumn As Short
         Number = 0

@@ -171,7 +171,7 @@ Partial Class Form1
         Me.DataGridViewTextBoxColumn74 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn75 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Ico = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Font = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.FontFlag = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PB00, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PB01, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1776,7 +1776,7 @@ Partial Class Form1
         'dgrMain
         '
         Me.dgrMain.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgrMain.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Numb, Me.Catg, Me.DataGridViewTextBoxColumn71, Me.DataGridViewTextBoxColumn72, Me.DataGridViewTextBoxColumn73, Me.DataGridViewTextBoxColumn74, Me.DataGridViewTextBoxColumn75, Me.Ico, Me.Font})
+        Me.dgrMain.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Numb, Me.Catg, Me.DataGridViewTextBoxColumn71, Me.DataGridViewTextBoxColumn72, Me.DataGridViewTextBoxColumn73, Me.DataGridViewTextBoxColumn74, Me.DataGridViewTextBoxColumn75, Me.Ico, Me.FontFlag})
         Me.dgrMain.Location = New System.Drawing.Point(835, 7)
         Me.dgrMain.Name = "dgrMain"
         Me.dgrMain.ShowEditingIcon = False
@@ -2137,10 +2137,10 @@ Partial Class Form1
         Me.Ico.Name = "Ico"
         Me.Ico.Width = 40
         '
-        'Font
+        'FontFlag
         '
-        Me.Font.HeaderText = "Font"
-        Me.Font.Name = "Font"
+        Me.FontFlag.HeaderText = "Font"
+        Me.FontFlag.Name = "FontFlag"
         '
         'Form1
         '
