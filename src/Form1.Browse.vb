@@ -47,41 +47,41 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim dntXL As New DataGridView
+        Data(0) = New DataGridView
 
-        GridCreator(dntXL)
+        GridCreator(Data(0))
 
-        Dim pLtmp As New DataGridView
-        Dim pNtmp As New DataGridView
-        Dim chrTmp As New DataGridView
-        Dim fllTmp As New DataGridView
-        Dim cslTmp As New DataGridView
-        Dim phsTmp As New DataGridView
-        Dim dblTmp As New DataGridView
-        Dim plnTmp As New DataGridView
-        Dim qltTmp As New DataGridView
-        Dim wltTmp As New DataGridView
-        Dim dltTmp As New DataGridView
-        Dim rltTmp As New DataGridView
-        Dim fvlTmp As New DataGridView
-        Dim pfoTmp As New DataGridView
-        Dim jvlTmp As New DataGridView
+        Data(1) = New DataGridView
+        Data(2) = New DataGridView
+        Data(3) = New DataGridView
+        Data(4) = New DataGridView
+        Data(5) = New DataGridView
+        Data(6) = New DataGridView
+        Data(7) = New DataGridView
+        Data(8) = New DataGridView
+        Data(9) = New DataGridView
+        Data(10) = New DataGridView
+        Data(11) = New DataGridView
+        Data(12) = New DataGridView
+        Data(13) = New DataGridView
+        Data(14) = New DataGridView
+        Data(15) = New DataGridView
 
-        GridCreator(pLtmp)
-        GridCreator(pNtmp)
-        GridCreator(chrTmp)
-        GridCreator(fllTmp)
-        GridCreator(cslTmp)
-        GridCreator(phsTmp)
-        GridCreator(dblTmp)
-        GridCreator(plnTmp)
-        GridCreator(qltTmp)
-        GridCreator(wltTmp)
-        GridCreator(dltTmp)
-        GridCreator(rltTmp)
-        GridCreator(fvlTmp)
-        GridCreator(pfoTmp)
-        GridCreator(jvlTmp)
+        GridCreator(Data(1))
+        GridCreator(Data(2))
+        GridCreator(Data(3))
+        GridCreator(Data(4))
+        GridCreator(Data(5))
+        GridCreator(Data(6))
+        GridCreator(Data(7))
+        GridCreator(Data(8))
+        GridCreator(Data(9))
+        GridCreator(Data(10))
+        GridCreator(Data(11))
+        GridCreator(Data(12))
+        GridCreator(Data(13))
+        GridCreator(Data(14))
+        GridCreator(Data(15))
 
         Knop(0) = PB00
         Knop(1) = PB01
@@ -116,24 +116,6 @@ Partial Public Class Form1
         Klab(13) = LB13
         Klab(14) = LB14
         Klab(15) = LB15
-
-
-        Data(0) = dntXL
-        Data(1) = pLtmp
-        Data(2) = pNtmp
-        Data(3) = chrTmp
-        Data(4) = fllTmp
-        Data(5) = cslTmp
-        Data(6) = phsTmp
-        Data(7) = dblTmp
-        Data(8) = plnTmp
-        Data(9) = qltTmp
-        Data(10) = wltTmp
-        Data(11) = dltTmp
-        Data(12) = rltTmp
-        Data(13) = fvlTmp
-        Data(14) = pfoTmp
-        Data(15) = jvlTmp
 
 
         Icnn(0) = PI00
