@@ -24,31 +24,31 @@ Partial Public Class Form1
                 ' A black label marks the measure chosen earlier, so reopening the panel repeats
                 ' that search after Clearer has emptied the old results.
                 If Mlab(i).ForeColor = Color.Black Then
-                    Dim Val As String = ""
+                    Dim DatPut As String = ""
                     ' The order of these values must stay the same as the mapping in PM0_Click.
                     Select Case i
                         Case 0
-                            Val = "2/4"
+                            DatPut = "2/4"
                         Case 1
-                            Val = "3/4"
+                            DatPut = "3/4"
                         Case 2
-                            Val = "4/4"
+                            DatPut = "4/4"
                         Case 3
-                            Val = "6/4"
+                            DatPut = "6/4"
                         Case 4
-                            Val = "6/8"
+                            DatPut = "6/8"
                         Case 5
-                            Val = "12/8"
+                            DatPut = "12/8"
                         Case 6
-                            Val = "8"
+                            DatPut = "8"
                         Case 7
-                            Val = "16"
+                            DatPut = "16"
                         Case 8
-                            Val = "0/0"
+                            DatPut = "0/0"
                         Case Else
-                            Val = "Dummy"
+                            DatPut = "Dummy"
                     End Select
-                    Searcher("Measure", Val)
+                    Searcher("Measure", DatPut)
                 End If
                 i = i + 1
             Loop Until i > 8
