@@ -289,8 +289,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_ResizeBegin(sender As Object, e As EventArgs) Handles MyBase.ResizeBegin
 
-        formX = Width
-        formY = Height
+        formWidth = Width
+        formHeight = Height
 
     End Sub
 
@@ -309,11 +309,11 @@ Partial Public Class Form1
         ' height-only or two-edge drag sets the width from the height. For example, height 400
         ' gives width 1.4837 × 400 ≈ 593. The two factors are reciprocals. VB rounds the Double
         ' result when assigning it to the Integer property.
-        If formX = Width Then Width = 1.483695652173913 * Height
-        If formY = Height Then Height = 0.673992673992674 * Width
+        If formWidth = Width Then Width = 1.483695652173913 * Height
+        If formHeight = Height Then Height = 0.673992673992674 * Width
         ' When both edges moved, the height wins and the width follows it. When neither moved, the
         ' two lines above run in turn and leave the size about the same.
-        If Not formX = Width And Not formY = Height Then Width = 1.483695652173913 * Height
+        If Not formWidth = Width And Not formHeight = Height Then Width = 1.483695652173913 * Height
     End Sub
 
 

@@ -3,11 +3,10 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The position fields start at 0 until a value is stored, so reading them earlier gives the
-    ''' top-left corner.
+    ''' The window's width and height when a resize drag begins.
     ''' </summary>
-    Dim formX As Integer    ' Nodig voor positie
-    Dim formY As Integer
+    Dim formWidth As Integer    ' Nodig voor positie
+    Dim formHeight As Integer
     ''' <summary>
     ''' As a Short this holds only -32768 to 32767, and a larger value assigned to it raises an
     ''' OverflowException.
