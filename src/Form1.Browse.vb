@@ -1,6 +1,3 @@
-Imports StyleFinder.Gritter
-Imports StyleFinder.Resizer
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -395,8 +392,6 @@ LB00.Click, LB01.Click, LB02.Click, LB03.Click, LB04.Click, LB05.Click, LB06.Cli
 
 
             End Select
-
-            Dim Totaal As Integer = dgrMain.Rows.Count - 1
 
             ' j becomes the first dgrMain row whose column 1 text contains Cat's digits,
             ' case-insensitive. Tab clicks reuse j as the base offset, so that category's rows

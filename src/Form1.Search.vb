@@ -609,8 +609,7 @@ Partial Public Class Form1
     ''' A double-click also raises MouseDown first, so a left double-click opens both pages.
     ''' </summary>
     Private Sub pbInternet_DoubleClick(sender As Object, e As EventArgs) Handles pbInternet.DoubleClick
-        Dim What As String = "http://www.style-site.example/"
-        System.Diagnostics.Process.Start(What)
+        System.Diagnostics.Process.Start("http://www.style-site.example/")
     End Sub
 
     Private Sub pbInternet_MouseDown(sender As Object, e As MouseEventArgs) Handles pbInternet.MouseDown
