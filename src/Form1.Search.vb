@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private Sub Pmeasure_Click(sender As Object, e As EventArgs) Handles Pmeasure.Click
 
         txtSearch.Visible = False
@@ -60,7 +58,6 @@ Partial Public Class Form1
             dgrMain.Sort(dgrMain.Columns(MainColumn.Number), System.ComponentModel.ListSortDirection.Ascending)
             lblActive.Visible = False
             txtSearch.Text = ""
-            '   ¡¡¡============================?Neutral
             i = 0
             Do
                 Knop(i).Image = imlButtons.Images(0)
@@ -70,7 +67,6 @@ Partial Public Class Form1
             Knop(0).Image = imlButtons.Images(1)
             Klab(0).ForeColor = Color.Black
 
-            '   ¡¡¡============================?Tabs_Load
 
             i = 0
             Do
@@ -94,7 +90,6 @@ Partial Public Class Form1
             Cat = 0
             lastCat = 0
             Tappie = 0
-            '   ¡¡¡============================?Buttons_Load
             j = 0
             ' Finds the first row whose category column contains "0". Column 0 must be sorted
             ' first so that the category's rows are contiguous. If no row matches, Rows(j) goes
@@ -113,7 +108,6 @@ Partial Public Class Form1
         ' index.
         Dim What As String = CType(sender, Control).Tag
 
-        '   ¡¡¡============================?Neutral
         i = 0
         Do
             Maat(i).Image = imlMeasure.Images(0)
@@ -121,7 +115,6 @@ Partial Public Class Form1
             i = i + 1
         Loop Until i > 8
 
-        '   ¡¡¡============================? Positions
 
         Maat(What).Image = imlMeasure.Images(1)
         Mlab(What).ForeColor = Color.Black
@@ -170,7 +163,6 @@ Partial Public Class Form1
             dgrMain.Sort(dgrMain.Columns(MainColumn.Number), System.ComponentModel.ListSortDirection.Ascending)
             lblActive.Visible = False
             txtSearch.Text = ""
-            '   ¡¡¡============================?Neutral
             i = 0
             Do
                 Knop(i).Image = imlButtons.Images(0)
@@ -180,7 +172,6 @@ Partial Public Class Form1
             Knop(0).Image = imlButtons.Images(1)
             Klab(0).ForeColor = Color.Black
 
-            '   ¡¡¡============================?Tabs_Load
 
             i = 0
             Do
@@ -195,7 +186,6 @@ Partial Public Class Form1
 
             Tapp(0).Image = imlTabs.Images(1)
             Tlab(0).ForeColor = Color.White
-            '   ¡¡¡============================?Buttons_Load
             j = 0
             While InStr(dgrMain.Rows(j).Cells(MainColumn.Category).Value, 0.ToString(), CompareMethod.Text) <= 0
                 j = j + 1
@@ -316,7 +306,6 @@ Partial Public Class Form1
                     Vlak(i).Visible = True
                     i = i + 1
                 Loop Until i > 9
-                '   ¡¡¡============================?Tabs_Load
 
                 i = 0
                 Do
@@ -367,7 +356,6 @@ Partial Public Class Form1
                         Tlab(3).Visible = False
                         Tlab(4).Visible = False
                 End Select
-                '   ¡¡¡============================?Buttons_Load
 
                 j = 0
                 ' Finds the first row whose category column contains the current category number
